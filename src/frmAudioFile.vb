@@ -312,7 +312,7 @@ Public Class frmAudioFile
                                 RefreshProgress("File created: " + strFilePath)
 
                                 'Move the wav file
-                                System.IO.File.Move(strCurrentFilePath + "\" + strFileNameWithoutExtension + ".wav", strNewFilePath + "\" + strFileNameWithoutExtension + ".wav")
+                                System.IO.File.Move(strCurrentFilePath + IO.Path.DirectorySeparatorChar + strFileNameWithoutExtension + ".wav", strNewFilePath + IO.Path.DirectorySeparatorChar + strFileNameWithoutExtension + ".wav")
                                 ChildFileCount = ChildFileCount + 1
 
                             End If
