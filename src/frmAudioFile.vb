@@ -118,8 +118,15 @@ Public Class frmAudioFile
         'Section header
         RefreshProgress("============================================== Creating Text Files from Audio Files =======================================", False, False)
 
-        intJobsToCopy = CInt(TextBoxInboxJobsToCopy.Text)
-        intInboxJobs = CInt(TextBoxInboxJobs.Text)
+        Try
+            intJobsToCopy = CInt(TextBoxInboxJobsToCopy.Text)
+            intInboxJobs = CInt(TextBoxInboxJobs.Text)
+        Catch exCInt As Exception
+            ' An empty or non-numeric count (the Inbox count stays empty when a folder is
+            ' missing) stops the run before any file is moved.
+            RefreshProgress("Error: " + exCInt.Message + " Process stopped.  No files were moved.")
+            Exit Sub
+        End Try
 
         ' Caps the request at the Inbox count. For example, 9 to copy with 6 jobs becomes 6, and
         ' the text box is updated to match.
@@ -128,7 +135,7 @@ Public Class frmAudioFile
             intJobsToCopy = intInboxJobs
         End If
 
-        If Not F0010_AudioFiles_Inbox_To_Working(txtAudioInboxDirectoryPath.Text, m_strWorkingRemote, intJobsToCopy) Then
+        If Not F0010_AudioFiles_Inbox_To_Working(m_strInboxRemote, m_strWorkingRemote, intJobsToCopy) Then
             RefreshProgress("Error processing audio files. Process stopped.  Archive and move will not occur.")
         Else
             ' Archiving runs only after every selected job has been moved. It is given the same
@@ -291,10 +298,9 @@ Public Class frmAudioFile
                                 Dim strCurrentFilePath As String = IO.Path.GetDirectoryName(File) 'This is from the original file
                                 ' Maps the Inbox path onto the Working path so the job's subfolder
                                 ' layout is kept. For example, with Inbox C:\In and Working
-                                ' C:\Work, C:\In\Job1\Sub\a.wav gives C:\Work\Job1\Sub. Replace is
-                                ' an ordinal, case-sensitive match, so the Inbox text box must
-                                ' match the scanned Inbox path character for character, or the
-                                ' path comes back unchanged.
+                                ' C:\Work, C:\In\Job1\Sub\a.wav gives C:\Work\Job1\Sub. The caller
+                                ' passes the configured Inbox that is scanned above, not the Inbox
+                                ' text box, so the Replace always finds it.
                                 Dim strNewFilePath As String = strCurrentFilePath.Replace(strInboxRemoteDirectory, strWorkingRemoteDirectory) 'This is the new directory
 
                                 'Does directory exist?

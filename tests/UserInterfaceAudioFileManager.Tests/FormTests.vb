@@ -199,6 +199,33 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub CreateWorkingFiles_ToCopyNotANumber_StopsAndMovesNothing()
+        MakeAllFolders()
+        MakeFile("Inbox/Job1/Dictation.wav")
+        Dim f As frmAudioFile = StartForm()
+
+        f.TextBoxInboxJobsToCopy.Text = "x"
+        f.ButtonCreateWorkingFiles.PerformClick()
+
+        Assert.Contains("Process stopped.  No files were moved.", f.txtStatus.Text)
+        Assert.True(File.Exists("Inbox/Job1/Dictation.wav"))
+    End Sub
+
+    <Fact>
+    Public Sub CreateWorkingFiles_UsesTheConfiguredInbox_WhenTheInboxBoxIsEdited()
+        MakeAllFolders()
+        MakeFolders("Elsewhere")
+        MakeFile("Inbox/Job1/Dictation.wav")
+        Dim f As frmAudioFile = StartForm()
+
+        f.txtAudioInboxDirectoryPath.Text = "Elsewhere"
+        f.ButtonCreateWorkingFiles.PerformClick()
+
+        Assert.True(File.Exists("Working/Job1/Dictation.wav"))
+        Assert.True(File.Exists("Working/Job1/Dictation.txt"))
+    End Sub
+
+    <Fact>
     Public Sub CreateWorkingFiles_LogsAJobWithoutWavFiles_AndStillArchivesIt()
         MakeAllFolders()
         MakeFile("Inbox/Job1/Job1.xml")
