@@ -77,7 +77,7 @@ Public Class FormTests
     End Function
 
     <Fact>
-    Public Sub Job1_Start_ShowsPathsIndicatorsAndCounts()
+    Public Sub Start_ShowsPathsIndicatorsAndCounts()
         MakeAllFolders()
         MakeFolders("Inbox/Job1", "Inbox/Job2", "Working/Job3")
 
@@ -98,7 +98,7 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub Job2_RedX_CreatesTheFolder_AndTheWorkingIndicatorsFollowEachOther()
+    Public Sub RedX_CreatesTheFolder_AndTheWorkingIndicatorsFollowEachOther()
         MakeFolders("Inbox", "InboxArchive", "OutboxArchive")
         Dim f As frmAudioFile = StartForm()
         Assert.True(IsRedX(f.PictureBoxOutboxExists))
@@ -131,7 +131,7 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub Job3_JobsToCopy_OnePlusNotANumberAndRefresh()
+    Public Sub JobsToCopy_OnePlusNotANumberAndRefresh()
         MakeAllFolders()
         MakeFolders("Inbox/Job1", "Inbox/Job2", "Inbox/Job3")
         Dim f As frmAudioFile = StartForm()
@@ -153,7 +153,7 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub Job4_CreateWorkingFiles_MovesTheWavFilesAndArchivesTheJobXml()
+    Public Sub CreateWorkingFiles_MovesTheWavFilesAndArchivesTheJobXml()
         MakeAllFolders()
         For Each strJob As String In {"Job1", "Job2"}
             MakeFile("Inbox/" + strJob + "/Dictation.wav", "audio")
@@ -261,7 +261,7 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub Job5_MoveWorkingFilesToOutbox_SplitsWavAndText()
+    Public Sub MoveWorkingFilesToOutbox_SplitsWavAndText()
         MakeAllFolders()
         MakeFile("Working/Job1/Dictation.wav", "audio")
         MakeFile("Working/Job1/Dictation.txt", "text")
@@ -277,7 +277,7 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub Job6_Clear_LeavesOnlyTheBlankEntry()
+    Public Sub Clear_LeavesOnlyTheBlankEntry()
         MakeAllFolders()
         Dim f As frmAudioFile = StartForm()
         Assert.Contains("Inbox Jobs = 0.", f.txtStatus.Text)
@@ -288,7 +288,7 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub Job7_OpenInNotepad_HandsTheLogToNotepad()
+    Public Sub OpenInNotepad_HandsTheLogToNotepad()
         MakeAllFolders()
         Environment.SetEnvironmentVariable("STUB_LOG", Path.Combine(m_strRoot, "stub.log"))
         Dim f As frmAudioFile = StartForm()
@@ -301,7 +301,7 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub Job8_OpenFolder_HandsTheFolderToExplorer()
+    Public Sub OpenFolder_HandsTheFolderToExplorer()
         MakeAllFolders()
         MakeFolders("Outbox/Job1")
         Environment.SetEnvironmentVariable("STUB_LOG", Path.Combine(m_strRoot, "stub.log"))
