@@ -276,7 +276,7 @@ Public Class frmAudioFile
             'Get the list of first level directories in the Inbox
             Dim DirList As String() = IO.Directory.GetDirectories(m_strInboxRemote)
             Dim DirectoryCount As Integer = DirList.Count
-            Dim FileCounter As Integer = 0
+            Dim JobCounter As Integer = 0
 
             'Loop through and process the first level directories
             For Each Dir As String In DirList
@@ -346,14 +346,13 @@ Public Class frmAudioFile
                     Return False
                 End If
 
-                ' Counts job directories, not files. A directory with no .wav files still uses up
-                ' one of the jobs to copy.
-                FileCounter = FileCounter + 1
+                ' A directory with no .wav files still uses up one of the jobs to copy.
+                JobCounter = JobCounter + 1
 
                 ' The test runs only after a directory has been processed, so at least one job is
                 ' always handled. With 5 Inbox jobs and intJobsToCopy = 2, the first two
                 ' directories are processed. With 0 or less, only the first one is.
-                If FileCounter >= intJobsToCopy Then
+                If JobCounter >= intJobsToCopy Then
                     Exit For
                 End If
 
