@@ -269,13 +269,12 @@ Public Class frmAudioFile
 
     Private Function F0010_AudioFiles_Inbox_To_Working(strInboxRemoteDirectory As String, strWorkingRemoteDirectory As String, intJobsToCopy As Integer) As Boolean
         ' The method name is used only as a prefix for the error text.
-        Dim strMethodName As String = System.Reflection.MethodBase.GetCurrentMethod().Name.ToString.Replace("()", "").ToString
+        Dim strMethodName As String = System.Reflection.MethodBase.GetCurrentMethod().Name.Replace("()", "")
         Dim strError As String = ""
 
         Try
             'Get the list of first level directories in the Inbox
             Dim DirList As String() = IO.Directory.GetDirectories(m_strInboxRemote)
-            Dim DirectoryCount As Integer = DirList.Count
             Dim JobCounter As Integer = 0
 
             'Loop through and process the first level directories
@@ -529,7 +528,7 @@ Public Class frmAudioFile
     ''' </summary>
     Private Sub CountInboxWorkingJobs()
         Dim strError As String = ""
-        Dim strMethodName As String = System.Reflection.MethodBase.GetCurrentMethod().Name.ToString.Replace("()", "").ToString
+        Dim strMethodName As String = System.Reflection.MethodBase.GetCurrentMethod().Name.Replace("()", "")
 
         Try
             'Assumes each directory at the root of the path represents a job
@@ -572,7 +571,7 @@ Public Class frmAudioFile
 
     Private Sub JobsToCopySetToOne()
         Dim strError As String = ""
-        Dim strMethodName As String = System.Reflection.MethodBase.GetCurrentMethod().Name.ToString.Replace("()", "").ToString
+        Dim strMethodName As String = System.Reflection.MethodBase.GetCurrentMethod().Name.Replace("()", "")
 
         Try
             TextBoxInboxJobsToCopy.Text = "1"
@@ -585,7 +584,7 @@ Public Class frmAudioFile
 
     Private Sub JobsToCopyIncrimentOne()
         Dim strError As String = ""
-        Dim strMethodName As String = System.Reflection.MethodBase.GetCurrentMethod().Name.ToString.Replace("()", "").ToString
+        Dim strMethodName As String = System.Reflection.MethodBase.GetCurrentMethod().Name.Replace("()", "")
         Dim strJobsToCopy As String
 
         Try

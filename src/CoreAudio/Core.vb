@@ -12,7 +12,7 @@ Namespace CoreAudio
         ''' job folder is removed once no file is left in it.
         ''' </summary>
         Public Sub F0030_CoreAudio_MoveFiles(strSource As String, strDestination As String, ByRef strOutputLog As String, ArrFileNames As ArrayList, intJobsToCopy As Integer, strSearchPattern As String)
-            Dim strMethodName As String = System.Reflection.MethodBase.GetCurrentMethod().Name.ToString.Replace("()", "").ToString
+            Dim strMethodName As String = System.Reflection.MethodBase.GetCurrentMethod().Name.Replace("()", "")
 
             Try
                 Dim intJobCounter As Integer = 0
@@ -43,7 +43,7 @@ Namespace CoreAudio
         ''' folders are removed from strWorking.
         ''' </summary>
         Public Sub MoveFiles_FromWorking(strWorking As String, strInboxArchive As String, strOutbox As String, ByRef strOutputLog As String, ArrFileNames As ArrayList)
-            Dim strMethodName As String = System.Reflection.MethodBase.GetCurrentMethod().Name.ToString.Replace("()", "").ToString
+            Dim strMethodName As String = System.Reflection.MethodBase.GetCurrentMethod().Name.Replace("()", "")
 
             Try
                 For Each strJobDirectory As String In IO.Directory.GetDirectories(strWorking)
