@@ -40,6 +40,7 @@ Public Class FormTests
     Inherits TempFolderTest
 
     Private m_oForm As frmAudioFile
+    Private ReadOnly m_strStubLog As String = Path.Combine(m_strRoot, "stub.log")
 
     Public Overrides Sub Dispose()
         If m_oForm IsNot Nothing Then m_oForm.Dispose()
@@ -68,12 +69,11 @@ Public Class FormTests
 
     ' The stand-ins in stubs/ write what they were handed to the file that STUB_LOG names.
     Private Function StubLogOnceItHas(strExpected As String) As String
-        Dim strLog As String = Path.Combine(m_strRoot, "stub.log")
         For intTry As Integer = 1 To 100
-            If File.Exists(strLog) AndAlso File.ReadAllText(strLog).Contains(strExpected) Then Exit For
+            If File.Exists(m_strStubLog) AndAlso File.ReadAllText(m_strStubLog).Contains(strExpected) Then Exit For
             Threading.Thread.Sleep(100)
         Next
-        Return If(File.Exists(strLog), File.ReadAllText(strLog), "")
+        Return If(File.Exists(m_strStubLog), File.ReadAllText(m_strStubLog), "")
     End Function
 
     <Fact>
@@ -290,7 +290,7 @@ Public Class FormTests
     <Fact>
     Public Sub OpenInNotepad_HandsTheLogToNotepad()
         MakeAllFolders()
-        Environment.SetEnvironmentVariable("STUB_LOG", Path.Combine(m_strRoot, "stub.log"))
+        Environment.SetEnvironmentVariable("STUB_LOG", m_strStubLog)
         Dim f As frmAudioFile = StartForm()
 
         f.ButtonOpenLogInNotepad.PerformClick()
@@ -304,7 +304,7 @@ Public Class FormTests
     Public Sub OpenFolder_HandsTheFolderToExplorer()
         MakeAllFolders()
         MakeFolders("Outbox/Job1")
-        Environment.SetEnvironmentVariable("STUB_LOG", Path.Combine(m_strRoot, "stub.log"))
+        Environment.SetEnvironmentVariable("STUB_LOG", m_strStubLog)
         Dim f As frmAudioFile = StartForm()
 
         f.btnOpenAudioOutboxDirectoryPath.PerformClick()
